@@ -16,7 +16,13 @@ Module Program
             ui.SetApartmentState(ApartmentState.STA)
             ui.IsBackground = True
             ui.Start()
-            Do Until mainForm IsNot Nothing AndAlso mainForm.Visible
+            ' Closing the main form ends the program's message loop and thread, as a user does
+            ' when leaving it, so the test domain can unload.
+            AddHandler AppDomain.CurrentDomain.DomainUnload, Sub()
+                                                                 mainForm.Invoke(Sub() mainForm.Close())
+                                                                 ui.Join(5000)
+                                                             End Sub
+            Do Until mainForm IsNot Nothing AndAlso mainForm.Visible AndAlso mainForm.InvokeRequired
                 Thread.Sleep(100)
                 mainForm = Application.OpenForms.OfType(Of form1)().FirstOrDefault()
             Loop
