@@ -653,11 +653,11 @@ Public Module Subnet
     Sub getSubnetMask(correctCidr As Integer, ByRef subnetArray() As Integer)
         'determines netmask from cidr notation
         For a As Integer = 0 To 2
-            If correctCidr < 16 Then
+            If correctCidr <= 16 Then
                 subnetArray = {userSubnet(3, correctCidr), 0, 0}
-            ElseIf correctCidr > 15 And correctCidr < 24 Then
+            ElseIf correctCidr > 16 And correctCidr <= 24 Then
                 subnetArray = {255, userSubnet(3, correctCidr), 0}
-            ElseIf correctCidr > 23 Then
+            ElseIf correctCidr > 24 Then
                 subnetArray = {255, 255, userSubnet(3, correctCidr)}
             End If
         Next

@@ -19,6 +19,15 @@ Public Class AnswerTests
     End Sub
 
     <Fact>
+    Sub FirstTierMaskOfASlash24Subnet()
+        Assert.Empty(FillForm("172.16.0.0/16", "200", "20"))
+        Run(Sub()
+                AssertMarks("S1", "255", "254")
+                AssertMarks("S2", "0", "255")
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub SecondTierAnswersAreMarked()
         Assert.Empty(FillForm("192.168.1.0/24", "50", "20"))
         Run(Sub()
