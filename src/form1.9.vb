@@ -19,10 +19,10 @@ Partial Public Class form1
     End Sub
     Private Sub form1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Key code 190 is the main-keyboard period and Keys.Decimal the keypad one. Either moves
-        ' focus to the next octet box, and suppressing the key keeps the dot out of the text. The
-        ' form only sees these keys first when KeyPreview is on.
+        ' focus to the next box in tab order, as Tab does, and suppressing the key keeps the dot
+        ' out of the text. The form only sees these keys first when KeyPreview is on.
         If e.KeyCode = 190 Or e.KeyCode = Keys.Decimal Then
-            System.Windows.Forms.SendKeys.Send("{TAB}")
+            Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
             e.SuppressKeyPress = True
 
         End If
