@@ -43,7 +43,9 @@ Partial Public Class form1
         Try
 
             ' Ranks the user counts so firstTier ends up largest and secondTier next; in
-            ' three-tier mode branch B is then slotted into that order, shifting the others down.
+            ' three-tier mode branch B is then slotted into that order, shifting the others down;
+            ' in two-tier mode there is no third tier, whatever an earlier fill left.
+            thirdTier = 0
             firstTier = branchATextBox.Text 'grab branchA and hq textbox values
             If firstTier < hqTextBox.Text Then 'hq should be the larger network
                 secondTier = firstTier

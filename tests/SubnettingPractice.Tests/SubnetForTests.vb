@@ -1,0 +1,68 @@
+Public Class SubnetForTests
+
+    ''' <summary>
+    ''' With HQ 50, Branch A 20 and Branch B 10 in 3-Tier, the tables are titled HQ, Branch A and
+    ''' Branch B; WAN always goes to GroupBox5. Row r's network is 192.168.1.(64 r).
+    ''' </summary>
+    <Theory>
+    <InlineData("HQ", "GroupBox2", "U0", 0)>
+    <InlineData("Branch A", "GroupBox3", "U1", 1)>
+    <InlineData("Branch B", "GroupBox4", "U2", 2)>
+    <InlineData("WAN", "GroupBox5", "U3", 3)>
+    Sub SubnetForCopiesTheRowIntoItsTable(site As String, table As String, prefix As String, row As Integer)
+        Assert.Empty(FillForm("192.168.1.0/24", "50", "20", "10"))
+        Assert.Empty(Messages(Sub()
+                                  TypeFirstTierRow(row)
+                                  Box("SF" & row).Text = site
+                                  Dim copied = My.Forms.form1.Controls.Find(table, False)(0).Controls
+                                  Assert.Equal({"26", "168", "1", (64 * row).ToString(), (64 * row + 63).ToString(), "192"},
+                                               {copied(prefix & "00").Text, copied(prefix & "01").Text, copied(prefix & "02").Text, copied(prefix & "03").Text, copied(prefix & "12").Text, copied(prefix & "15").Text})
+                                  Assert.True(Box("N2" & row).Font.Strikeout)
+                                  Assert.True(Box("B1" & row).Font.Strikeout)
+                                  Assert.False(Box("N2" & (row + 1) Mod 4).Font.Strikeout)
+                              End Sub))
+    End Sub
+
+    <Fact>
+    Sub BranchAInTheSecondTierWorksOutItsSubnets()
+        Assert.Empty(FillForm("192.168.1.0/24", "50", "20"))
+        Run(Sub()
+                TypeFirstTierRow(1)
+                Box("SF1").Text = "Branch A"
+                Assert.Equal(27UI, secondTierCorrectCidr)
+                Assert.Equal({168, 1, 64, 168, 1, 96}, {secondTierNetwork(0, 0), secondTierNetwork(1, 0), secondTierNetwork(2, 0), secondTierNetwork(0, 1), secondTierNetwork(1, 1), secondTierNetwork(2, 1)})
+                Assert.Equal({95, 127}, {secondTierBroadcast(2, 0), secondTierBroadcast(2, 1)})
+                Assert.Equal(257, secondTierNetwork(2, 2))
+                Assert.True(Box("STN22").ReadOnly)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub NonNumericTextInTheRowIsReported()
+        Assert.Empty(FillForm("192.168.1.0/24", "50", "20"))
+        Dim shown = Messages(Sub()
+                                 Box("F21").Text = "x"
+                                 Box("SF1").Text = "HQ"
+                                 Assert.Equal("", Box("SF1").Text)
+                             End Sub)
+        Assert.Equal({"Invalid input detected in the relevant fields."}, shown)
+    End Sub
+
+    <Fact>
+    Sub WanInASiteTableCopiesItsColumnIntoTheWanTable()
+        Assert.Empty(FillForm("192.168.1.0/24", "50", "20"))
+        Run(Sub()
+                TypeFirstTierRow(1)
+                Box("SF1").Text = "Branch A"
+                For Each answer In {("STN", secondTierNetwork), ("STF", secondTierFirstHost), ("STL", secondTierLastHost), ("STB", secondTierBroadcast)}
+                    Box(answer.Item1 & "21").Text = answer.Item2(2, 1)
+                Next
+                Box("STSF1").Text = "WAN"
+                Assert.Equal({"27", "96", "127"}, {Box("U300").Text, Box("U303").Text, Box("U312").Text})
+                Assert.True(Box("STN21").Font.Strikeout)
+                Assert.Equal({96, 97, 98, 99, 252}, {wanArray(3, 0), wanArray(6, 0), wanArray(9, 0), wanArray(12, 0), wanArray(15, 0)})
+                Assert.Equal({100, 101, 102, 103}, {wanArray(3, 1), wanArray(6, 1), wanArray(9, 1), wanArray(12, 1)})
+            End Sub)
+    End Sub
+
+End Class
