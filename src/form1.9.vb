@@ -294,50 +294,35 @@ Partial Public Class form1
         markAnswer(sender, firstTierSubnetMask(sender.name.substring(1, 1)))
     End Sub
 
-    Private Sub secondTierAnswer_TextChanged(sender As System.Object, e As System.EventArgs) _
+    Private Sub siteTierAnswer_TextChanged(sender As System.Object, e As System.EventArgs) _
     Handles STF00.TextChanged, STF01.TextChanged, STF02.TextChanged, STF10.TextChanged, STF11.TextChanged, STF12.TextChanged, STF20.TextChanged, STF21.TextChanged, STF22.TextChanged, _
     STL00.TextChanged, STL01.TextChanged, STL02.TextChanged, STL10.TextChanged, STL11.TextChanged, STL12.TextChanged, STL20.TextChanged, STL21.TextChanged, STL22.TextChanged, _
     STB00.TextChanged, STB01.TextChanged, STB02.TextChanged, STB10.TextChanged, STB11.TextChanged, STB12.TextChanged, STB20.TextChanged, STB21.TextChanged, STB22.TextChanged, _
-    STS00.TextChanged, STS10.TextChanged, STS20.TextChanged
-
-        ' The letter after "ST" picks the array and the next two digits the cell, so STL21 reads
-        ' secondTierLastHost(2, 1); the mask boxes STS00, STS10 and STS20 read
-        ' secondTierSubnetMask(0), (1) and (2).
-        Dim i = sender.name.substring(3, 1)
-        Dim j = sender.name.substring(4, 1)
-        Select Case sender.name.substring(2, 1)
-            Case "F"
-                markAnswer(sender, secondTierFirstHost(i, j))
-            Case "L"
-                markAnswer(sender, secondTierLastHost(i, j))
-            Case "B"
-                markAnswer(sender, secondTierBroadcast(i, j))
-            Case "S"
-                markAnswer(sender, secondTierSubnetMask(i))
-        End Select
-    End Sub
-
-    Private Sub thirdTierAnswer_TextChanged(sender As System.Object, e As System.EventArgs) _
-    Handles TTN00.TextChanged, TTN01.TextChanged, TTN02.TextChanged, TTN10.TextChanged, TTN11.TextChanged, TTN12.TextChanged, TTN20.TextChanged, TTN21.TextChanged, TTN22.TextChanged, _
+    STS00.TextChanged, STS10.TextChanged, STS20.TextChanged, _
+    TTN00.TextChanged, TTN01.TextChanged, TTN02.TextChanged, TTN10.TextChanged, TTN11.TextChanged, TTN12.TextChanged, TTN20.TextChanged, TTN21.TextChanged, TTN22.TextChanged, _
     TTF00.TextChanged, TTF01.TextChanged, TTF02.TextChanged, TTF10.TextChanged, TTF11.TextChanged, TTF12.TextChanged, TTF20.TextChanged, TTF21.TextChanged, TTF22.TextChanged, _
     TTL00.TextChanged, TTL01.TextChanged, TTL02.TextChanged, TTL10.TextChanged, TTL11.TextChanged, TTL12.TextChanged, TTL20.TextChanged, TTL21.TextChanged, TTL22.TextChanged, _
     TTB00.TextChanged, TTB01.TextChanged, TTB02.TextChanged, TTB10.TextChanged, TTB11.TextChanged, TTB12.TextChanged, TTB20.TextChanged, TTB21.TextChanged, TTB22.TextChanged, _
     TTS00.TextChanged, TTS10.TextChanged, TTS20.TextChanged
 
-        ' The names are read as in the second tier, with "TT" in place of "ST".
+        ' "ST" picks the second tier's arrays and "TT" the third's; the letter after it picks the
+        ' array and the next two digits the cell, so STL21 reads secondTierLastHost(2, 1), and the
+        ' mask boxes TTS00, TTS10 and TTS20 read thirdTierSubnetMask(0), (1) and (2). The second
+        ' tier's network boxes have their own handler.
+        Dim second As Boolean = sender.name.StartsWith("ST")
         Dim i = sender.name.substring(3, 1)
         Dim j = sender.name.substring(4, 1)
         Select Case sender.name.substring(2, 1)
             Case "N"
                 markAnswer(sender, thirdTierNetwork(i, j))
             Case "F"
-                markAnswer(sender, thirdTierFirstHost(i, j))
+                markAnswer(sender, If(second, secondTierFirstHost, thirdTierFirstHost)(i, j))
             Case "L"
-                markAnswer(sender, thirdTierLastHost(i, j))
+                markAnswer(sender, If(second, secondTierLastHost, thirdTierLastHost)(i, j))
             Case "B"
-                markAnswer(sender, thirdTierBroadcast(i, j))
+                markAnswer(sender, If(second, secondTierBroadcast, thirdTierBroadcast)(i, j))
             Case "S"
-                markAnswer(sender, thirdTierSubnetMask(i))
+                markAnswer(sender, If(second, secondTierSubnetMask, thirdTierSubnetMask)(i))
         End Select
     End Sub
 
