@@ -150,9 +150,8 @@ Public Module Subnet
                     firstTierNetwork(0, i) = octetCounter
                     multiplier += 1
                     ' Carry into the octet above: with first tier /17 (block 128) and user /14,
-                    ' slots become 0.128, 1.0 and 1.128. The carry happens only when the user
-                    ' prefix is below 15.
-                    If userCidr < 15 Then
+                    ' slots become 0.128, 1.0 and 1.128.
+                    If userCidr < 16 Then
                         If firstTierNetwork(1, i) = 256 Then
                             firstTierNetwork(1, i) = 0
                             octetCounter += 1
@@ -227,20 +226,21 @@ Public Module Subnet
 
         Next
 
-        ' Per octet, a 0 in slot 0's broadcast means the octet never changes, and 255 means it is
+        ' Per octet, a 0 in slot 0's broadcast means the octet keeps the network's value (an
+        ' octet above the block's, or the block's own where a block is 1), and 255 means it is
         ' always full. A value that makes 256 when one block is added is the last block. Otherwise
-        ' the broadcast is the previous one plus one block.
+        ' the broadcast is the network plus one block, less one.
         For y As Integer = 1 To 5
             For x As Integer = 0 To 2
                 If Not firstTierBroadcast(x, y) = 257 Then
                     If firstTierBroadcast(x, 0) = 0 Then
-                        firstTierBroadcast(x, y) = 0
+                        firstTierBroadcast(x, y) = firstTierNetwork(x, y)
                     ElseIf firstTierBroadcast(x, 0) = 255 Then
                         firstTierBroadcast(x, y) = 255
                     ElseIf firstTierBroadcast(x, y) + userSubnet(2, firstTierCorrectCidr) = 256 Then
                         firstTierBroadcast(x, y) = 255
                     Else
-                        firstTierBroadcast(x, y) = firstTierBroadcast(x, (y - 1)) + userSubnet(2, firstTierCorrectCidr)
+                        firstTierBroadcast(x, y) = firstTierNetwork(x, y) + userSubnet(2, firstTierCorrectCidr) - 1
                     End If
                 End If
             Next
@@ -350,8 +350,8 @@ Public Module Subnet
                 secondTierNetwork(c, d) = secondTierNetwork(c, 0)
             Next
         Next
-        'checks whether the second tier notation is a bigger subnet id than the fist tier notation
-        If (secondTierCorrectCidr - firstTierCorrectCidr) = 1 Then
+        'checks whether the second tier notation is a bigger subnet id than the fist tier notation, or the same
+        If (secondTierCorrectCidr - firstTierCorrectCidr) <= 1 Then
             For e As Integer = 0 To 2
                 secondTierNetwork(e, 2) = 257
                 secondTierFirstHost(e, 2) = 257
@@ -369,8 +369,10 @@ Public Module Subnet
                 secondTierNetwork(0, f) = secondTierNetwork(0, (f - 1)) + userSubnet(2, secondTierCorrectCidr)
             ElseIf secondTierCorrectCidr >= 17 And secondTierCorrectCidr <= 24 Then
                 secondTierNetwork(1, f) = secondTierNetwork(1, (f - 1)) + userSubnet(2, secondTierCorrectCidr)
+                If secondTierNetwork(1, f) = 256 Then secondTierNetwork(1, f) = 0 : secondTierNetwork(0, f) += 1
             ElseIf secondTierCorrectCidr >= 25 Then
                 secondTierNetwork(2, f) = secondTierNetwork(2, (f - 1)) + userSubnet(2, secondTierCorrectCidr)
+                If secondTierNetwork(2, f) = 256 Then secondTierNetwork(2, f) = 0 : secondTierNetwork(1, f) += 1
             End If
         Next
 
@@ -420,17 +422,19 @@ Public Module Subnet
             For r As Integer = 0 To 2
                 If Not secondTierBroadcast(r, q) = 257 Then
                     If secondTierBroadcast(r, 0) = 0 Then
-                        secondTierBroadcast(r, q) = 0
+                        secondTierBroadcast(r, q) = secondTierNetwork(r, q)
                     ElseIf secondTierBroadcast(r, 0) = 255 Then
                         secondTierBroadcast(r, q) = 255
+                    ElseIf secondTierNetwork(r, 1) = secondTierNetwork(r, 0) Then
+                        secondTierBroadcast(r, q) = secondTierNetwork(r, q)
                     ElseIf secondTierBroadcast(r, q) + userSubnet(2, secondTierCorrectCidr) = 256 Then
                         secondTierBroadcast(r, q) = 255
                     ElseIf secondTierCorrectCidr <= 16 Then
-                        secondTierBroadcast(0, q) = (secondTierBroadcast(r, (q - 1)) + userSubnet(2, secondTierCorrectCidr))
+                        secondTierBroadcast(0, q) = (secondTierNetwork(r, q) + userSubnet(2, secondTierCorrectCidr) - 1)
                     ElseIf secondTierCorrectCidr >= 17 And secondTierCorrectCidr <= 24 Then
-                        secondTierBroadcast(1, q) = (secondTierBroadcast(r, (q - 1)) + userSubnet(2, secondTierCorrectCidr))
+                        secondTierBroadcast(1, q) = (secondTierNetwork(r, q) + userSubnet(2, secondTierCorrectCidr) - 1)
                     ElseIf secondTierCorrectCidr >= 25 Then
-                        secondTierBroadcast(2, q) = (secondTierBroadcast(r, (q - 1)) + userSubnet(2, secondTierCorrectCidr))
+                        secondTierBroadcast(2, q) = (secondTierNetwork(r, q) + userSubnet(2, secondTierCorrectCidr) - 1)
                     End If
                 End If
             Next
@@ -441,6 +445,8 @@ Public Module Subnet
                 secondTierBroadcast(s, 2) = 255
             ElseIf secondTierBroadcast(s, 2) + userSubnet(2, secondTierCorrectCidr) = 256 Then
                 secondTierBroadcast(s, 2) = 255
+                Exit For
+            Else
                 Exit For
             End If
         Next
@@ -462,6 +468,17 @@ Public Module Subnet
             If Not secondTierBroadcast(2, x) = 257 Then secondTierLastHost(2, x) = (secondTierBroadcast(2, x) - 1)
         Next
 
+        ' A tier as large as the first fills the row's block alone, so its second subnet is not
+        ' listed either; slot 1 was needed above for the first subnet's broadcast.
+        If secondTierCorrectCidr = firstTierCorrectCidr Then
+            For e As Integer = 0 To 2
+                secondTierNetwork(e, 1) = 257
+                secondTierFirstHost(e, 1) = 257
+                secondTierLastHost(e, 1) = 257
+                secondTierBroadcast(e, 1) = 257
+            Next
+        End If
+
 
     End Sub
 
@@ -478,8 +495,8 @@ Public Module Subnet
                 thirdTierNetwork(c, d) = thirdTierNetwork(c, 0)
             Next
         Next
-        'checks whether the third tier notation is a bigger subnet id than the fist tier notation
-        If (thirdTierCorrectCidr - firstTierCorrectCidr) = 1 Then
+        'checks whether the third tier notation is a bigger subnet id than the fist tier notation, or the same
+        If (thirdTierCorrectCidr - firstTierCorrectCidr) <= 1 Then
             For e As Integer = 0 To 2
                 thirdTierNetwork(e, 2) = 257
                 thirdTierFirstHost(e, 2) = 257
@@ -496,8 +513,10 @@ Public Module Subnet
                 thirdTierNetwork(0, f) = thirdTierNetwork(0, (f - 1)) + userSubnet(2, thirdTierCorrectCidr)
             ElseIf thirdTierCorrectCidr > 15 And thirdTierCorrectCidr < 25 Then
                 thirdTierNetwork(1, f) = thirdTierNetwork(1, (f - 1)) + userSubnet(2, thirdTierCorrectCidr)
+                If thirdTierNetwork(1, f) = 256 Then thirdTierNetwork(1, f) = 0 : thirdTierNetwork(0, f) += 1
             ElseIf thirdTierCorrectCidr > 24 Then
                 thirdTierNetwork(2, f) = thirdTierNetwork(2, (f - 1)) + userSubnet(2, thirdTierCorrectCidr)
+                If thirdTierNetwork(2, f) = 256 Then thirdTierNetwork(2, f) = 0 : thirdTierNetwork(1, f) += 1
             End If
         Next
 
@@ -547,17 +566,19 @@ Public Module Subnet
             For r As Integer = 0 To 2
                 If Not thirdTierBroadcast(r, q) = 257 Then
                     If thirdTierBroadcast(r, 0) = 0 Then
-                        thirdTierBroadcast(r, q) = 0
+                        thirdTierBroadcast(r, q) = thirdTierNetwork(r, q)
                     ElseIf thirdTierBroadcast(r, 0) = 255 Then
                         thirdTierBroadcast(r, q) = 255
+                    ElseIf thirdTierNetwork(r, 1) = thirdTierNetwork(r, 0) Then
+                        thirdTierBroadcast(r, q) = thirdTierNetwork(r, q)
                     ElseIf thirdTierBroadcast(r, q) + userSubnet(2, thirdTierCorrectCidr) = 256 Then
                         thirdTierBroadcast(r, q) = 255
                     ElseIf thirdTierCorrectCidr <= 16 Then
-                        thirdTierBroadcast(0, q) = (thirdTierBroadcast(r, (q - 1)) + userSubnet(2, thirdTierCorrectCidr))
+                        thirdTierBroadcast(0, q) = (thirdTierNetwork(r, q) + userSubnet(2, thirdTierCorrectCidr) - 1)
                     ElseIf thirdTierCorrectCidr >= 17 And thirdTierCorrectCidr <= 24 Then
-                        thirdTierBroadcast(1, q) = (thirdTierBroadcast(r, (q - 1)) + userSubnet(2, thirdTierCorrectCidr))
+                        thirdTierBroadcast(1, q) = (thirdTierNetwork(r, q) + userSubnet(2, thirdTierCorrectCidr) - 1)
                     ElseIf thirdTierCorrectCidr >= 25 Then
-                        thirdTierBroadcast(2, q) = (thirdTierBroadcast(r, (q - 1)) + userSubnet(2, thirdTierCorrectCidr))
+                        thirdTierBroadcast(2, q) = (thirdTierNetwork(r, q) + userSubnet(2, thirdTierCorrectCidr) - 1)
                     End If
                 End If
             Next
@@ -568,6 +589,8 @@ Public Module Subnet
                 thirdTierBroadcast(s, 2) = 255
             ElseIf thirdTierBroadcast(s, 2) + userSubnet(2, thirdTierCorrectCidr) = 256 Then
                 thirdTierBroadcast(s, 2) = 255
+                Exit For
+            Else
                 Exit For
             End If
         Next
@@ -588,6 +611,17 @@ Public Module Subnet
         For x As Integer = 0 To 2
             If Not thirdTierBroadcast(2, x) = 257 Then thirdTierLastHost(2, x) = (thirdTierBroadcast(2, x) - 1)
         Next
+
+        ' A tier as large as the first fills the row's block alone, so its second subnet is not
+        ' listed either; slot 1 was needed above for the first subnet's broadcast.
+        If thirdTierCorrectCidr = firstTierCorrectCidr Then
+            For e As Integer = 0 To 2
+                thirdTierNetwork(e, 1) = 257
+                thirdTierFirstHost(e, 1) = 257
+                thirdTierLastHost(e, 1) = 257
+                thirdTierBroadcast(e, 1) = 257
+            Next
+        End If
 
 
     End Sub

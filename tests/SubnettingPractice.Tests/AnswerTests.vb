@@ -27,6 +27,15 @@ Public Class AnswerTests
             End Sub)
     End Sub
 
+    ''' <summary>A /24 block in a /16 (200 hosts), and /26 blocks that carry into the third octet (50 hosts).</summary>
+    <Theory>
+    <InlineData("200", "B11", "1", "0")>
+    <InlineData("50", "B24", "63", "255")>
+    Sub LaterFirstTierBroadcastsAreMarked(hq As String, box As String, right As String, wrong As String)
+        Assert.Empty(FillForm("172.16.0.0/16", hq, "20"))
+        Run(Sub() AssertMarks(box, right, wrong))
+    End Sub
+
     <Fact>
     Sub SecondTierAnswersAreMarked()
         Assert.Empty(FillForm("192.168.1.0/24", "50", "20"))

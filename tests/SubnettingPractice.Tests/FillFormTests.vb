@@ -48,13 +48,15 @@ Public Class FillFormTests
         Run(Sub() Assert.True(Box("N20").ReadOnly))
     End Sub
 
-    <Fact>
-    Sub APrefixOtherThan8Or16Or24IsNotedAndStillFills()
-        Assert.Equal({"Note: Subnetting from anything except /8, /16, /24 networks may not work correctly. (I'm looking into it.)"}, FillForm("192.168.1.0/26", "20", "10"))
+    <Theory>
+    <InlineData("192.168.1.0/26", "20", "10", 2, 1, 32)>
+    <InlineData("10.0.0.0/15", "20000", "10000", 0, 2, 1)>
+    Sub APrefixOtherThan8Or16Or24IsNotedAndStillFills(address As String, hq As String, branchA As String, octet As Integer, slot As Integer, network As Integer)
+        Assert.Equal({"Note: Subnetting from anything except /8, /16, /24 networks may not work correctly. (I'm looking into it.)"}, FillForm(address, hq, branchA))
         Run(Sub()
                 Assert.Equal("HQ", My.Forms.form1.GroupBox2.Text)
                 Assert.False(Box("N20").ReadOnly)
-                Assert.Equal(32, firstTierNetwork(2, 1))
+                Assert.Equal(network, firstTierNetwork(octet, slot))
             End Sub)
     End Sub
 

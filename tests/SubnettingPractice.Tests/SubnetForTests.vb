@@ -37,6 +37,28 @@ Public Class SubnetForTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Octets are the address's second to fourth; "257.257.257" marks a slot that is not listed.
+    ''' </summary>
+    <Theory>
+    <InlineData("192.168.0.0/24", "50", "10", Nothing, 1, "Branch A", 2, "168.0.96", "168.0.111")>
+    <InlineData("192.168.0.0/24", "50", "20", "10", 2, "Branch B", 2, "168.0.160", "168.0.175")>
+    <InlineData("192.168.128.0/24", "100", "50", Nothing, 0, "Branch A", 1, "168.128.64", "168.128.127")>
+    <InlineData("172.16.0.0/16", "1000", "200", Nothing, 0, "Branch A", 1, "16.1.0", "16.1.255")>
+    <InlineData("172.16.0.0/16", "500", "100", Nothing, 0, "Branch A", 2, "16.1.0", "16.1.127")>
+    <InlineData("192.168.1.0/24", "50", "40", Nothing, 0, "Branch A", 1, "257.257.257", "257.257.257")>
+    Sub ASiteTableListsTheSubnetsOfItsRow(address As String, hq As String, branchA As String, branchB As String, row As Integer, site As String, slot As Integer, network As String, broadcast As String)
+        Assert.Empty(FillForm(address, hq, branchA, branchB))
+        Run(Sub()
+                TypeFirstTierRow(row)
+                Box("SF" & row).Text = site
+                Dim third = My.Forms.form1.GroupBox4.Text = site
+                Dim networks = If(third, thirdTierNetwork, secondTierNetwork)
+                Dim broadcasts = If(third, thirdTierBroadcast, secondTierBroadcast)
+                Assert.Equal({network, broadcast}, {String.Join(".", networks(0, slot), networks(1, slot), networks(2, slot)), String.Join(".", broadcasts(0, slot), broadcasts(1, slot), broadcasts(2, slot))})
+            End Sub)
+    End Sub
+
     <Fact>
     Sub NonNumericTextInTheRowIsReported()
         Assert.Empty(FillForm("192.168.1.0/24", "50", "20"))
