@@ -55,7 +55,7 @@ Partial Public Class form1
             End If
 
             If threeTierRadio.Checked Then 'if using 3 tiers (hq, branchA, branchB)
-                If firstTier > branchBTextBox.Text And secondTier < branchBTextBox.Text Then 'use branchB for 2nd largest network
+                If firstTier >= branchBTextBox.Text And secondTier < branchBTextBox.Text Then 'use branchB for 2nd largest network
                     thirdTier = secondTier
                     secondTier = branchBTextBox.Text
                 ElseIf firstTier < branchBTextBox.Text Then 'use branchB for 1st largest network

@@ -98,6 +98,11 @@ Public Class AnswerTests
                 Assert.True(Box("F24").ReadOnly)
                 Box("F24").Text = "1"
                 Assert.Equal(SystemColors.Control, Box("F24").BackColor)
+                For Each bitBox In {"sub0Bit", "STB0", "TTB0", "WAN0"}
+                    Dim colour = Box(bitBox).BackColor
+                    Box(bitBox).Text = "x"
+                    Assert.Equal(colour, Box(bitBox).BackColor)
+                Next
             End Sub)
     End Sub
 

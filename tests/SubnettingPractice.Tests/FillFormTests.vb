@@ -24,11 +24,13 @@ Public Class FillFormTests
     <InlineData("1000", "500", "200", "HQ", "Branch A", "Branch B")>
     <InlineData("200", "1000", "500", "Branch A", "Branch B", "HQ")>
     <InlineData("500", "200", "1000", "Branch B", "HQ", "Branch A")>
+    <InlineData("1000", "500", "1000", "HQ", "Branch B", "Branch A")>
     Sub ThreeTiersAreRankedBySize(hq As String, branchA As String, branchB As String, first As String, second As String, third As String)
         Assert.Empty(FillForm("172.16.0.0/16", hq, branchA, branchB))
         Run(Sub()
                 Dim form = My.Forms.form1
                 Assert.Equal({first, second, third}, {form.GroupBox2.Text, form.GroupBox3.Text, form.GroupBox4.Text})
+                Assert.True(firstTier >= secondTier AndAlso secondTier >= thirdTier)
                 Assert.Equal(22UI, firstTierCorrectCidr)
                 Assert.False(Box("TTN20").ReadOnly)
             End Sub)
