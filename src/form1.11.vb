@@ -2,8 +2,9 @@ Partial Public Class form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Shared by the nine tier boxes. It acts only when a box's text becomes exactly "WAN", which
-    ''' is case-sensitive. Members are late-bound on Object, so this file needs Option Strict Off.
+    ''' Shared by the nine tier boxes. It acts only when a second or third tier box's text becomes
+    ''' exactly "WAN", which is case-sensitive. Members are late-bound on Object, so this file needs
+    ''' Option Strict Off.
     ''' </summary>
     Private Sub subForWAN_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles FTSF0.TextChanged, FTSF1.TextChanged, FTSF2.TextChanged, STSF0.TextChanged, STSF1.TextChanged, STSF2.TextChanged, TTSF0.TextChanged, TTSF1.TextChanged, TTSF2.TextChanged
         Try
@@ -27,8 +28,8 @@ Partial Public Class form1
                             ' here, so empty boxes are skipped and their slots stay 0.
                             If item.name = ("STN" & i & col) And item.text <> Nothing Then
                                 ' Non-numeric text fails this conversion to UInteger. The Catch
-                                ' below swallows it, leaving boxes already struck through and the
-                                ' WAN table unchanged.
+                                ' below reports it and empties the tier box, leaving boxes already
+                                ' struck through and the WAN table unchanged.
                                 dataArray(i + 1) = item.text
                                 item.font = New Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
 
@@ -119,6 +120,10 @@ Partial Public Class form1
                             dataArray(i + 13) = thirdTierSubnetMask(i)
                         Next
                     Next
+                Else
+                    ' The first site's table ("F") has no worked-out tier of its own to copy, so
+                    ' the WAN table is left as it is.
+                    Exit Sub
                 End If
 
                 For Each item As Object In GroupBox5.Controls
@@ -137,7 +142,8 @@ Partial Public Class form1
                 fillWANArray(dataArray)
             End If
         Catch ex As Exception
-
+            MsgBox("Invalid input detected in the relevant fields.")
+            sender.text = ""
         End Try
 
     End Sub

@@ -59,13 +59,15 @@ Public Class SubnetForTests
             End Sub)
     End Sub
 
-    <Fact>
-    Sub NonNumericTextInTheRowIsReported()
+    <Theory>
+    <InlineData("F21", "SF1", "HQ")>
+    <InlineData("STF21", "STSF1", "WAN")>
+    Sub NonNumericTextInTheRowIsReported(answer As String, subnetFor As String, site As String)
         Assert.Empty(FillForm("192.168.1.0/24", "50", "20"))
         Dim shown = Messages(Sub()
-                                 Box("F21").Text = "x"
-                                 Box("SF1").Text = "HQ"
-                                 Assert.Equal("", Box("SF1").Text)
+                                 Box(answer).Text = "x"
+                                 Box(subnetFor).Text = site
+                                 Assert.Equal("", Box(subnetFor).Text)
                              End Sub)
         Assert.Equal({"Invalid input detected in the relevant fields."}, shown)
     End Sub
@@ -84,6 +86,9 @@ Public Class SubnetForTests
                 Assert.True(Box("STN21").Font.Strikeout)
                 Assert.Equal({96, 97, 98, 99, 252}, {wanArray(3, 0), wanArray(6, 0), wanArray(9, 0), wanArray(12, 0), wanArray(15, 0)})
                 Assert.Equal({100, 101, 102, 103}, {wanArray(3, 1), wanArray(6, 1), wanArray(9, 1), wanArray(12, 1)})
+                Box("FTSF0").Text = "WAN"
+                Assert.Equal({"27", "96"}, {Box("U300").Text, Box("U303").Text})
+                Assert.Equal(96, wanArray(3, 0))
             End Sub)
     End Sub
 
