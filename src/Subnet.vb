@@ -35,9 +35,9 @@ Public Module Subnet
 
     Public Sub clearform()
         ' create a list of controls to search for
-        Dim buttonList As List(Of Control) = New List(Of Control)
+        Dim textBoxList As List(Of Control) = New List(Of Control)
         ' search the list of controls at the desired depth
-        For Each x As TextBox In FindControlRecursive(buttonList, form1, GetType(TextBox))
+        For Each x As TextBox In FindControlRecursive(textBoxList, form1, GetType(TextBox))
             If Not x.Tag = "Period" And Not x.Tag = "start" And TypeOf x Is TextBox Then
                 x.ReadOnly = True
                 x.Text = ""
@@ -110,10 +110,10 @@ Public Module Subnet
                 firstTierNetwork(c, d) = 0
             Next
         Next
-        Dim difference As Integer
-        'Getting difference between first and second tier subnet ids
-        difference = System.Math.Round(userSubnet(4, userCidr) / userSubnet(4, firstTierCorrectCidr), 0)
-        If difference > 6 Then difference = 5
+        Dim subnetCount As Integer
+        'number of first tier subnets that fit in the user's network
+        subnetCount = System.Math.Round(userSubnet(4, userCidr) / userSubnet(4, firstTierCorrectCidr), 0)
+        If subnetCount > 6 Then subnetCount = 5
 
         'get the firstTierCorrect Subnet Mask
         If (firstTierCorrectCidr <= 16) Then
@@ -134,7 +134,7 @@ Public Module Subnet
         End If
 
         If firstTierCorrectCidr <= 16 Then
-            For i = 1 To difference
+            For i = 1 To subnetCount
                 ' A product of 256 has rolled past the octet and is not stored, which leaves that
                 ' octet at 0.
                 If userSubnet(2, firstTierCorrectCidr) * i <> 256 Or userSubnet(2, firstTierCorrectCidr) * i = 0 Then firstTierNetwork(0, i) = userSubnet(2, firstTierCorrectCidr) * i
@@ -144,7 +144,7 @@ Public Module Subnet
             Dim octetCounter As Integer
             multiplier = 1
             octetCounter = 0
-            For i = 1 To difference
+            For i = 1 To subnetCount
                 If userCidr < 16 Then
                     firstTierNetwork(1, i) = userSubnet(2, firstTierCorrectCidr) * multiplier
                     firstTierNetwork(0, i) = octetCounter
@@ -168,7 +168,7 @@ Public Module Subnet
             Dim octetCounter As Integer
             multiplier = 1
             octetCounter = 0
-            For i = 1 To difference
+            For i = 1 To subnetCount
                 If userCidr < 24 Then
                     firstTierNetwork(2, i) = userSubnet(2, firstTierCorrectCidr) * multiplier
                     firstTierNetwork(1, i) = octetCounter
@@ -334,12 +334,12 @@ Public Module Subnet
     End Sub
 
 
-    Sub calculateSecondTier(tempArray)
+    Sub calculateSecondTier(subnetAnswers)
         For c As Integer = 0 To 2
-            ' tempArray(1) to (3) are the network octets of the tier's first subnet, and (4) to
-            ' (6) are its first-host octets.
-            secondTierNetwork(c, 0) = tempArray(c + 1)
-            secondTierFirstHost(c, 0) = tempArray(c + 4)
+            ' subnetAnswers(1) to (3) are the network octets of the tier's first subnet, and (4)
+            ' to (6) are its first-host octets.
+            secondTierNetwork(c, 0) = subnetAnswers(c + 1)
+            secondTierFirstHost(c, 0) = subnetAnswers(c + 4)
         Next
         ' Turns the second-tier host count into the longest prefix that still holds it.
         secondTierCorrectCidr = getCorrectCidr(secondTier)
@@ -482,10 +482,10 @@ Public Module Subnet
 
     End Sub
 
-    Sub calculatethirdTier(tempArray)
+    Sub calculatethirdTier(subnetAnswers)
         For c As Integer = 0 To 2
-            thirdTierNetwork(c, 0) = tempArray(c + 1)
-            thirdTierFirstHost(c, 0) = tempArray(c + 4)
+            thirdTierNetwork(c, 0) = subnetAnswers(c + 1)
+            thirdTierFirstHost(c, 0) = subnetAnswers(c + 4)
         Next
         thirdTierCorrectCidr = getCorrectCidr(thirdTier)
         getSubnetMask(thirdTierCorrectCidr, thirdTierSubnetMask)
@@ -626,21 +626,21 @@ Public Module Subnet
 
     End Sub
 
-    Sub fillWANArray(tempArray)
+    Sub fillWANArray(subnetAnswers)
         'adds 30 to the first cell, and 30 to the second cell of the first point to point subnet.
         wanArray(0, 0) = 30
         wanArray(0, 1) = 30
         'pulls valid user subnet entries and places a correct byte in the first byte
         For x = 1 To 3
-            wanArray(x, 0) = tempArray(x)
-            wanArray(x + 3, 0) = tempArray(x)
-            wanArray(x + 6, 0) = tempArray(x)
-            wanArray(x + 9, 0) = tempArray(x)
+            wanArray(x, 0) = subnetAnswers(x)
+            wanArray(x + 3, 0) = subnetAnswers(x)
+            wanArray(x + 6, 0) = subnetAnswers(x)
+            wanArray(x + 9, 0) = subnetAnswers(x)
             'repeats first step for the second byte
-            wanArray(x, 1) = tempArray(x)
-            wanArray(x + 3, 1) = tempArray(x)
-            wanArray(x + 6, 1) = tempArray(x)
-            wanArray(x + 9, 1) = tempArray(x)
+            wanArray(x, 1) = subnetAnswers(x)
+            wanArray(x + 3, 1) = subnetAnswers(x)
+            wanArray(x + 6, 1) = subnetAnswers(x)
+            wanArray(x + 9, 1) = subnetAnswers(x)
         Next
         ' Each group's fourth octet is one above the previous group's, and column 1 continues at
         ' four above column 0's network. A start of 128 gives 128 to 131 in column 0 and 132 to

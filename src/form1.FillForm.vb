@@ -6,11 +6,11 @@ Partial Public Class form1
     ''' titles, then sets which answer boxes the learner may type in. Most failed checks show a
     ''' message and return early.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles newSubnetButton.Click
+    Private Sub newSubnetButton_Click(sender As Object, e As EventArgs) Handles newSubnetButton.Click
 
         clearform()
 
-        Dim nameList As New List(Of Control)
+        Dim textBoxList As New List(Of Control)
         Dim cidr As UInteger
         Dim octet1 As UInteger
         Dim octet2 As UInteger
@@ -181,7 +181,7 @@ Partial Public Class form1
             'end - Validate user input
 
             'disable readonly on all textboxes
-            For Each TB As TextBox In FindControlRecursive(nameList, Me, GetType(TextBox))
+            For Each TB As TextBox In FindControlRecursive(textBoxList, Me, GetType(TextBox))
                 If Not TB.Tag = "Period" And Not TB.Tag = "start" And TypeOf (TB) Is TextBox Then 'except periods
                     TB.ReadOnly = False
                     TB.TabStop = True
@@ -191,7 +191,7 @@ Partial Public Class form1
 
             'disable readonly on specific textboxes
             If cidr >= 8 And cidr <= 15 Then 'first sig octet is readonly
-                For Each TB As TextBox In FindControlRecursive(nameList, Me, GetType(TextBox))
+                For Each TB As TextBox In FindControlRecursive(textBoxList, Me, GetType(TextBox))
                     If TB.Tag = "octet1" Or TB.Tag = "subOctet1" Then
                         TB.ReadOnly = True
                         TB.TabStop = False
@@ -206,7 +206,7 @@ Partial Public Class form1
                 Next
 
                 'readonly on cidr fields
-                For Each TB As TextBox In FindControlRecursive(nameList, Me, GetType(TextBox))
+                For Each TB As TextBox In FindControlRecursive(textBoxList, Me, GetType(TextBox))
                     If TB.Tag = "subOctet1" Then
                         TB.Text = 255
                         TB.ReadOnly = True
@@ -216,7 +216,7 @@ Partial Public Class form1
                 Next
 
             ElseIf cidr > 15 And cidr < 24 Then
-                For Each TB As TextBox In FindControlRecursive(nameList, Me, GetType(TextBox))
+                For Each TB As TextBox In FindControlRecursive(textBoxList, Me, GetType(TextBox))
                     If TB.Tag = "octet1" Or TB.Tag = "octet2" Then
                         TB.ReadOnly = True
                         TB.TabStop = False
@@ -235,7 +235,7 @@ Partial Public Class form1
                     End If
                 Next
 
-                For Each TB As TextBox In FindControlRecursive(nameList, Me, GetType(TextBox))
+                For Each TB As TextBox In FindControlRecursive(textBoxList, Me, GetType(TextBox))
                     If TB.Tag = "subOctet1" Or TB.Tag = "subOctet2" Then
                         TB.Text = 255
                         TB.ReadOnly = True
@@ -246,7 +246,7 @@ Partial Public Class form1
 
             ElseIf cidr > 23 And cidr < 33 Then
 
-                For Each TB As TextBox In FindControlRecursive(nameList, Me, GetType(TextBox))
+                For Each TB As TextBox In FindControlRecursive(textBoxList, Me, GetType(TextBox))
                     If TB.Tag = "octet1" Or TB.Tag = "octet2" Or TB.Tag = "octet3" Then
                         TB.ReadOnly = True
                         TB.TabStop = False
@@ -262,7 +262,7 @@ Partial Public Class form1
                 Next
 
                 'let the tool designate the quad 4
-                For Each TB As TextBox In FindControlRecursive(nameList, Me, GetType(TextBox))
+                For Each TB As TextBox In FindControlRecursive(textBoxList, Me, GetType(TextBox))
                     If TB.Tag = "subOctet1" Or TB.Tag = "subOctet2" Or TB.Tag = "subOctet3" Then
                         TB.Text = 255
                         TB.ReadOnly = True
@@ -275,7 +275,7 @@ Partial Public Class form1
             Else
                 ' A prefix outside 8-32 locks every answer box, leaving only the Period and start
                 ' boxes as they were.
-                For Each TB As TextBox In FindControlRecursive(nameList, Me, GetType(TextBox))
+                For Each TB As TextBox In FindControlRecursive(textBoxList, Me, GetType(TextBox))
                     If Not TB.Tag = "Period" And Not TB.Tag = "start" And TypeOf (TB) Is TextBox Then
                         TB.ReadOnly = True
                         TB.TabStop = False

@@ -15,11 +15,11 @@ Partial Public Class form1
                 Dim col As Integer = sender.name.substring(4, 1)
                 ' Layout: 0 = CIDR, 1-3 network, 4-6 first, 7-9 last, 10-12 broadcast, 13-15 mask.
                 ' Each group holds three octets.
-                Dim dataArray(15) As UInteger
+                Dim subnetAnswers(15) As UInteger
 
 
                 If tier = "S" Then
-                    dataArray(0) = secondTierCorrectCidr
+                    subnetAnswers(0) = secondTierCorrectCidr
 
                     For Each item As Object In GroupBox3.Controls
                         For i = 0 To 2
@@ -30,7 +30,7 @@ Partial Public Class form1
                                 ' Non-numeric text fails this conversion to UInteger. The Catch
                                 ' below reports it and empties the tier box, leaving boxes already
                                 ' struck through and the WAN table unchanged.
-                                dataArray(i + 1) = item.text
+                                subnetAnswers(i + 1) = item.text
                                 item.font = New Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
 
                             End If
@@ -40,7 +40,7 @@ Partial Public Class form1
                         For i = 0 To 2
 
                             If item.name = ("STF" & i & col) And item.text <> Nothing Then
-                                dataArray(i + 4) = item.text
+                                subnetAnswers(i + 4) = item.text
                                 item.font = New Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
 
                             End If
@@ -50,7 +50,7 @@ Partial Public Class form1
                         For i = 0 To 2
 
                             If item.name = ("STL" & i & col) And item.text <> Nothing Then
-                                dataArray(i + 7) = item.text
+                                subnetAnswers(i + 7) = item.text
                                 item.font = New Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
 
                             End If
@@ -60,7 +60,7 @@ Partial Public Class form1
                         For i = 0 To 2
 
                             If item.name = ("STB" & i & col) And item.text <> Nothing Then
-                                dataArray(i + 10) = item.text
+                                subnetAnswers(i + 10) = item.text
                                 item.font = New Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
 
                             End If
@@ -68,19 +68,19 @@ Partial Public Class form1
                         Next
 
                         For i = 0 To 2
-                            dataArray(i + 13) = secondTierSubnetMask(i)
+                            subnetAnswers(i + 13) = secondTierSubnetMask(i)
                         Next
 
                     Next
                 ElseIf tier = "T" Then
 
-                    dataArray(0) = thirdTierCorrectCidr
+                    subnetAnswers(0) = thirdTierCorrectCidr
 
                     For Each item As Object In GroupBox4.Controls
                         For i = 0 To 2
 
                             If item.name = ("TTN" & i & col) And item.text <> Nothing Then
-                                dataArray(i + 1) = item.text
+                                subnetAnswers(i + 1) = item.text
                                 item.font = New Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
 
                             End If
@@ -90,7 +90,7 @@ Partial Public Class form1
                         For i = 0 To 2
 
                             If item.name = ("TTF" & i & col) And item.text <> Nothing Then
-                                dataArray(i + 4) = item.text
+                                subnetAnswers(i + 4) = item.text
                                 item.font = New Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
 
                             End If
@@ -100,7 +100,7 @@ Partial Public Class form1
                         For i = 0 To 2
 
                             If item.name = ("TTL" & i & col) And item.text <> Nothing Then
-                                dataArray(i + 7) = item.text
+                                subnetAnswers(i + 7) = item.text
                                 item.font = New Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
 
                             End If
@@ -110,14 +110,14 @@ Partial Public Class form1
                         For i = 0 To 2
 
                             If item.name = ("TTB" & i & col) And item.text <> Nothing Then
-                                dataArray(i + 10) = item.text
+                                subnetAnswers(i + 10) = item.text
                                 item.font = New Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
 
                             End If
 
                         Next
                         For i = 0 To 2
-                            dataArray(i + 13) = thirdTierSubnetMask(i)
+                            subnetAnswers(i + 13) = thirdTierSubnetMask(i)
                         Next
                     Next
                 Else
@@ -133,13 +133,13 @@ Partial Public Class form1
                         ' result counts as a match.
                         If InStr(item.name, "U3" & i.ToString("00")) Then
                             ' Slots never filled show as 0.
-                            item.text = dataArray(i)
+                            item.text = subnetAnswers(i)
                         End If
                     Next
                 Next
 
 
-                fillWANArray(dataArray)
+                fillWANArray(subnetAnswers)
             End If
         Catch ex As Exception
             MsgBox("Invalid input detected in the relevant fields.")

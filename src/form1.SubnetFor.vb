@@ -22,8 +22,8 @@ Partial Public Class form1
                 ' Sixteen slots, indices 0–15. Slot 0 holds the correct CIDR, 1–3 the N cells, 4–6
                 ' the F cells, 7–9 the L cells, 10–12 the B cells and 13–15 the first-tier mask.
                 ' Blank cells leave their slot at 0.
-                Dim firstTierCorrectStdSSCidr(15) As UInteger
-                firstTierCorrectStdSSCidr(0) = firstTierCorrectCidr
+                Dim subnetAnswers(15) As UInteger
+                subnetAnswers(0) = firstTierCorrectCidr
                 ' Me.Controls holds only controls placed directly on the form. The N, F, L and B
                 ' answer cells must sit there, not inside a group box, or they are never found.
                 For Each ctl As Object In Me.Controls
@@ -36,7 +36,7 @@ Partial Public Class form1
                             ' CUInt throws on text that is not a non-negative whole number in the
                             ' UInteger range. Control then jumps to the Catch below. Cells handled
                             ' before the failing one keep their strikeout.
-                            firstTierCorrectStdSSCidr(N + 1) = CUInt(ctl.text)
+                            subnetAnswers(N + 1) = CUInt(ctl.text)
                             ' Strikeout marks the answer as used. It is applied only to cells
                             ' whose value was copied.
                             ctl.font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
@@ -44,26 +44,26 @@ Partial Public Class form1
                     Next
                     For F As Integer = 0 To 2
                         If ctl.name = "F" & F & Cnt And ctl.text <> Nothing Then
-                            firstTierCorrectStdSSCidr(F + 4) = CUInt(ctl.text)
+                            subnetAnswers(F + 4) = CUInt(ctl.text)
                             ctl.font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
                         End If
                     Next
                     For L As Integer = 0 To 2
                         If ctl.name = "L" & L & Cnt And ctl.text <> Nothing Then
-                            firstTierCorrectStdSSCidr(L + 7) = CUInt(ctl.text)
+                            subnetAnswers(L + 7) = CUInt(ctl.text)
                             ctl.font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
                         End If
                     Next
                     For B As Integer = 0 To 2
                         If ctl.name = "B" & B & Cnt And ctl.text <> Nothing Then
-                            firstTierCorrectStdSSCidr(B + 10) = CUInt(ctl.text)
+                            subnetAnswers(B + 10) = CUInt(ctl.text)
                             ctl.font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
                         End If
                     Next
                     ' These three slots take the mask whatever control is being visited. They are
                     ' the same for every row.
                     For Cnt1 As Integer = 0 To 2
-                        firstTierCorrectStdSSCidr(Cnt1 + 13) = firstTierSubnetMask(Cnt1)
+                        subnetAnswers(Cnt1 + 13) = firstTierSubnetMask(Cnt1)
                     Next
                 Next
                 ' Only the first group box whose caption equals the label is filled. If no caption
@@ -78,7 +78,7 @@ Partial Public Class form1
                             If InStr(tB.name, "U0" & Cnt2.ToString("00")) <> 0 Then
                                 ' The UInteger is turned into text through late binding. Slots
                                 ' left at 0 show "0".
-                                tB.text = firstTierCorrectStdSSCidr(Cnt2)
+                                tB.text = subnetAnswers(Cnt2)
                             End If
                         Next
                     Next
@@ -88,14 +88,14 @@ Partial Public Class form1
                     For Each tB As Object In GroupBox3.Controls
                         For Cnt2 As Integer = 0 To 15
                             If InStr(tB.name, "U1" & Cnt2.ToString("00")) <> 0 Then
-                                tB.text = firstTierCorrectStdSSCidr(Cnt2)
+                                tB.text = subnetAnswers(Cnt2)
                             End If
                         Next
                     Next
 
                     ' This call runs before the lock loop, which reads secondTierNetwork. This
                     ' table is the only one with tier-two cells to lock.
-                    calculateSecondTier(firstTierCorrectStdSSCidr)
+                    calculateSecondTier(subnetAnswers)
 
                     ' Cnt is reused as a row counter here. The label's row index is no longer
                     ' needed once the copy above is done.
@@ -156,13 +156,13 @@ Partial Public Class form1
                     For Each tB As Object In GroupBox4.Controls
                         For Cnt2 As Integer = 0 To 15
                             If InStr(tB.name, "U2" & Cnt2.ToString("00")) <> 0 Then
-                                tB.text = firstTierCorrectStdSSCidr(Cnt2)
+                                tB.text = subnetAnswers(Cnt2)
                             End If
                         Next
                     Next
 
                     ' This runs before the lock loop, which reads thirdTierNetwork.
-                    calculatethirdTier(firstTierCorrectStdSSCidr)
+                    calculatethirdTier(subnetAnswers)
 
                     For Cnt = 0 To 2
                         For N As Integer = 0 To 2
@@ -218,35 +218,35 @@ Partial Public Class form1
                 ' The Branch B branch follows the HQ layout exactly: the same slot order and the
                 ' same prefixes per group box.
                 Dim Cnt As Integer = sender.name.substring(2, 1)
-                Dim firstTierCorrectStdSSCidr(15) As UInteger
-                firstTierCorrectStdSSCidr(0) = firstTierCorrectCidr
+                Dim subnetAnswers(15) As UInteger
+                subnetAnswers(0) = firstTierCorrectCidr
                 For Each ctl As Object In Me.Controls
                     For N As Integer = 0 To 2
                         If ctl.name = "N" & N & Cnt And ctl.text <> Nothing Then
-                            firstTierCorrectStdSSCidr(N + 1) = CUInt(ctl.text)
+                            subnetAnswers(N + 1) = CUInt(ctl.text)
                             ctl.font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
                         End If
                     Next
                     For F As Integer = 0 To 2
                         If ctl.name = "F" & F & Cnt And ctl.text <> Nothing Then
-                            firstTierCorrectStdSSCidr(F + 4) = CUInt(ctl.text)
+                            subnetAnswers(F + 4) = CUInt(ctl.text)
                             ctl.font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
                         End If
                     Next
                     For L As Integer = 0 To 2
                         If ctl.name = "L" & L & Cnt And ctl.text <> Nothing Then
-                            firstTierCorrectStdSSCidr(L + 7) = CUInt(ctl.text)
+                            subnetAnswers(L + 7) = CUInt(ctl.text)
                             ctl.font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
                         End If
                     Next
                     For B As Integer = 0 To 2
                         If ctl.name = "B" & B & Cnt And ctl.text <> Nothing Then
-                            firstTierCorrectStdSSCidr(B + 10) = CUInt(ctl.text)
+                            subnetAnswers(B + 10) = CUInt(ctl.text)
                             ctl.font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
                         End If
                     Next
                     For Cnt1 As Integer = 0 To 2
-                        firstTierCorrectStdSSCidr(Cnt1 + 13) = firstTierSubnetMask(Cnt1)
+                        subnetAnswers(Cnt1 + 13) = firstTierSubnetMask(Cnt1)
                     Next
                 Next
 
@@ -256,7 +256,7 @@ Partial Public Class form1
                     For Each tB As Object In GroupBox2.Controls
                         For Cnt2 As Integer = 0 To 15
                             If InStr(tB.name, "U0" & Cnt2.ToString("00")) <> 0 Then
-                                tB.text = firstTierCorrectStdSSCidr(Cnt2)
+                                tB.text = subnetAnswers(Cnt2)
                             End If
                         Next
                     Next
@@ -266,13 +266,13 @@ Partial Public Class form1
                     For Each tB As Object In GroupBox3.Controls
                         For Cnt2 As Integer = 0 To 15
                             If InStr(tB.name, "U1" & Cnt2.ToString("00")) <> 0 Then
-                                tB.text = firstTierCorrectStdSSCidr(Cnt2)
+                                tB.text = subnetAnswers(Cnt2)
                             End If
                         Next
                     Next
 
                     ' This runs before the tier-two lock loop, which reads secondTierNetwork.
-                    calculateSecondTier(firstTierCorrectStdSSCidr)
+                    calculateSecondTier(subnetAnswers)
 
                     For Cnt = 0 To 2
                         For N As Integer = 0 To 2
@@ -321,13 +321,13 @@ Partial Public Class form1
                     For Each tB As Object In GroupBox4.Controls
                         For Cnt2 As Integer = 0 To 15
                             If InStr(tB.name, "U2" & Cnt2.ToString("00")) <> 0 Then
-                                tB.text = firstTierCorrectStdSSCidr(Cnt2)
+                                tB.text = subnetAnswers(Cnt2)
                             End If
                         Next
                     Next
 
                     ' This runs before the tier-three lock loop, which reads thirdTierNetwork.
-                    calculatethirdTier(firstTierCorrectStdSSCidr)
+                    calculatethirdTier(subnetAnswers)
 
                     For Cnt = 0 To 2
                         For N As Integer = 0 To 2
@@ -378,35 +378,35 @@ Partial Public Class form1
                 ' The Branch A branch follows the HQ layout: the same slot order, prefixes and
                 ' lock rules.
                 Dim Cnt As Integer = sender.name.substring(2, 1)
-                Dim firstTierCorrectStdSSCidr(15) As UInteger
-                firstTierCorrectStdSSCidr(0) = firstTierCorrectCidr
+                Dim subnetAnswers(15) As UInteger
+                subnetAnswers(0) = firstTierCorrectCidr
                 For Each ctl As Object In Me.Controls
                     For N As Integer = 0 To 2
                         If ctl.name = "N" & N & Cnt And ctl.text <> Nothing Then
-                            firstTierCorrectStdSSCidr(N + 1) = CUInt(ctl.text)
+                            subnetAnswers(N + 1) = CUInt(ctl.text)
                             ctl.font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
                         End If
                     Next
                     For F As Integer = 0 To 2
                         If ctl.name = "F" & F & Cnt And ctl.text <> Nothing Then
-                            firstTierCorrectStdSSCidr(F + 4) = CUInt(ctl.text)
+                            subnetAnswers(F + 4) = CUInt(ctl.text)
                             ctl.font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
                         End If
                     Next
                     For L As Integer = 0 To 2
                         If ctl.name = "L" & L & Cnt And ctl.text <> Nothing Then
-                            firstTierCorrectStdSSCidr(L + 7) = CUInt(ctl.text)
+                            subnetAnswers(L + 7) = CUInt(ctl.text)
                             ctl.font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
                         End If
                     Next
                     For B As Integer = 0 To 2
                         If ctl.name = "B" & B & Cnt And ctl.text <> Nothing Then
-                            firstTierCorrectStdSSCidr(B + 10) = CUInt(ctl.text)
+                            subnetAnswers(B + 10) = CUInt(ctl.text)
                             ctl.font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
                         End If
                     Next
                     For Cnt1 As Integer = 0 To 2
-                        firstTierCorrectStdSSCidr(Cnt1 + 13) = firstTierSubnetMask(Cnt1)
+                        subnetAnswers(Cnt1 + 13) = firstTierSubnetMask(Cnt1)
                     Next
                 Next
 
@@ -416,7 +416,7 @@ Partial Public Class form1
                     For Each tB As Object In GroupBox2.Controls
                         For Cnt2 As Integer = 0 To 15
                             If InStr(tB.name, "U0" & Cnt2.ToString("00")) <> 0 Then
-                                tB.text = firstTierCorrectStdSSCidr(Cnt2)
+                                tB.text = subnetAnswers(Cnt2)
                             End If
                         Next
                     Next
@@ -426,13 +426,13 @@ Partial Public Class form1
                     For Each tB As Object In GroupBox3.Controls
                         For Cnt2 As Integer = 0 To 15
                             If InStr(tB.name, "U1" & Cnt2.ToString("00")) <> 0 Then
-                                tB.text = firstTierCorrectStdSSCidr(Cnt2)
+                                tB.text = subnetAnswers(Cnt2)
                             End If
                         Next
                     Next
 
                     ' This runs before the tier-two lock loop, which reads secondTierNetwork.
-                    calculateSecondTier(firstTierCorrectStdSSCidr)
+                    calculateSecondTier(subnetAnswers)
 
                     For Cnt = 0 To 2
                         For N As Integer = 0 To 2
@@ -481,13 +481,13 @@ Partial Public Class form1
                     For Each tB As Object In GroupBox4.Controls
                         For Cnt2 As Integer = 0 To 15
                             If InStr(tB.name, "U2" & Cnt2.ToString("00")) <> 0 Then
-                                tB.text = firstTierCorrectStdSSCidr(Cnt2)
+                                tB.text = subnetAnswers(Cnt2)
                             End If
                         Next
                     Next
 
                     ' This runs before the tier-three lock loop, which reads thirdTierNetwork.
-                    calculatethirdTier(firstTierCorrectStdSSCidr)
+                    calculatethirdTier(subnetAnswers)
 
                     For Cnt = 0 To 2
                         For N As Integer = 0 To 2
@@ -536,35 +536,35 @@ Partial Public Class form1
 
                 ' The WAN row is collected and struck out exactly as for the other labels.
                 Dim Cnt As Integer = sender.name.substring(2, 1)
-                Dim firstTierCorrectStdSSCidr(15) As UInteger
-                firstTierCorrectStdSSCidr(0) = firstTierCorrectCidr
+                Dim subnetAnswers(15) As UInteger
+                subnetAnswers(0) = firstTierCorrectCidr
                 For Each ctl As Object In Me.Controls
                     For N As Integer = 0 To 2
                         If ctl.name = "N" & N & Cnt And ctl.text <> Nothing Then
-                            firstTierCorrectStdSSCidr(N + 1) = CUInt(ctl.text)
+                            subnetAnswers(N + 1) = CUInt(ctl.text)
                             ctl.font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
                         End If
                     Next
                     For F As Integer = 0 To 2
                         If ctl.name = "F" & F & Cnt And ctl.text <> Nothing Then
-                            firstTierCorrectStdSSCidr(F + 4) = CUInt(ctl.text)
+                            subnetAnswers(F + 4) = CUInt(ctl.text)
                             ctl.font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
                         End If
                     Next
                     For L As Integer = 0 To 2
                         If ctl.name = "L" & L & Cnt And ctl.text <> Nothing Then
-                            firstTierCorrectStdSSCidr(L + 7) = CUInt(ctl.text)
+                            subnetAnswers(L + 7) = CUInt(ctl.text)
                             ctl.font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
                         End If
                     Next
                     For B As Integer = 0 To 2
                         If ctl.name = "B" & B & Cnt And ctl.text <> Nothing Then
-                            firstTierCorrectStdSSCidr(B + 10) = CUInt(ctl.text)
+                            subnetAnswers(B + 10) = CUInt(ctl.text)
                             ctl.font = New System.Drawing.Font("Microsoft Sans Serif", 8.25, FontStyle.Strikeout)
                         End If
                     Next
                     For Cnt1 As Integer = 0 To 2
-                        firstTierCorrectStdSSCidr(Cnt1 + 13) = firstTierSubnetMask(Cnt1)
+                        subnetAnswers(Cnt1 + 13) = firstTierSubnetMask(Cnt1)
                     Next
                 Next
 
@@ -573,13 +573,13 @@ Partial Public Class form1
                 For Each tB As Object In GroupBox5.Controls
                     For Cnt2 As Integer = 0 To 15
                         If InStr(tB.name, "U3" & Cnt2.ToString("00")) <> 0 Then
-                            tB.text = firstTierCorrectStdSSCidr(Cnt2)
+                            tB.text = subnetAnswers(Cnt2)
                         End If
                     Next
                 Next
 
                 ' The same sixteen-slot array is passed on. No cells are locked for WAN.
-                fillWANArray(firstTierCorrectStdSSCidr)
+                fillWANArray(subnetAnswers)
 
 
             End If

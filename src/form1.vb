@@ -7,13 +7,13 @@ Partial Public Class form1
 
         ' Clearing the form also relocks this group's answer boxes and empties them, back to the
         ' state they had on load.
-        For Each MaskOctets In GroupBox4.Controls
+        For Each TB In GroupBox4.Controls
             ' Period boxes are skipped so the dots between octets stay as they are.
-            If MaskOctets.tag <> "Period" And TypeOf MaskOctets Is TextBox Then
-                MaskOctets.readonly = True
-                MaskOctets.tabstop = False
-                MaskOctets.text = ""
-                MaskOctets.backcolor = SystemColors.Control
+            If TB.tag <> "Period" And TypeOf TB Is TextBox Then
+                TB.readonly = True
+                TB.tabstop = False
+                TB.text = ""
+                TB.backcolor = SystemColors.Control
             End If
         Next
     End Sub
@@ -30,12 +30,12 @@ Partial Public Class form1
 
     Private Sub form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         'Yeah the GUI is really not very optmized for this. IT IS ANNOYING
-        For Each clickingIsAnnoying In Me.Controls
+        For Each ctl In Me.Controls
             ' Only boxes tagged "start" stay editable on load. Boxes tagged "Period" are the dots
             ' between octets and are left alone.
-            If Not clickingIsAnnoying.tag = "Period" And Not clickingIsAnnoying.tag = "start" And TypeOf clickingIsAnnoying Is TextBox Then
-                clickingIsAnnoying.readonly = True
-                clickingIsAnnoying.tabstop = False
+            If Not ctl.tag = "Period" And Not ctl.tag = "start" And TypeOf ctl Is TextBox Then
+                ctl.readonly = True
+                ctl.tabstop = False
 
             End If
         Next
@@ -46,34 +46,34 @@ Partial Public Class form1
             Vlans.tabstop = False
         Next
 
-        For Each MaskOctets In GroupBox2.Controls
-            If MaskOctets.tag <> "Period" And TypeOf MaskOctets Is TextBox Then
-                MaskOctets.readonly = True
-                MaskOctets.tabstop = False
-                MaskOctets.backcolor = SystemColors.Control
+        For Each TB In GroupBox2.Controls
+            If TB.tag <> "Period" And TypeOf TB Is TextBox Then
+                TB.readonly = True
+                TB.tabstop = False
+                TB.backcolor = SystemColors.Control
             End If
         Next
 
-        For Each MaskOctets In GroupBox3.Controls
-            If MaskOctets.tag <> "Period" And TypeOf MaskOctets Is TextBox Then
-                MaskOctets.readonly = True
-                MaskOctets.tabstop = False
-                MaskOctets.backcolor = SystemColors.Control
+        For Each TB In GroupBox3.Controls
+            If TB.tag <> "Period" And TypeOf TB Is TextBox Then
+                TB.readonly = True
+                TB.tabstop = False
+                TB.backcolor = SystemColors.Control
             End If
         Next
-        For Each MaskOctets In GroupBox4.Controls
-            If MaskOctets.tag <> "Period" And TypeOf MaskOctets Is TextBox Then
-                MaskOctets.readonly = True
-                MaskOctets.tabstop = False
-                MaskOctets.backcolor = SystemColors.Control
+        For Each TB In GroupBox4.Controls
+            If TB.tag <> "Period" And TypeOf TB Is TextBox Then
+                TB.readonly = True
+                TB.tabstop = False
+                TB.backcolor = SystemColors.Control
             End If
         Next
 
-        For Each MaskOctets In GroupBox5.Controls
-            If MaskOctets.tag <> "Period" And TypeOf MaskOctets Is TextBox Then
-                MaskOctets.readonly = True
-                MaskOctets.tabstop = False
-                MaskOctets.backcolor = SystemColors.Control
+        For Each TB In GroupBox5.Controls
+            If TB.tag <> "Period" And TypeOf TB Is TextBox Then
+                TB.readonly = True
+                TB.tabstop = False
+                TB.backcolor = SystemColors.Control
             End If
         Next
 
