@@ -1,4 +1,3 @@
-Imports System.Drawing.Drawing2D
 Partial Public Class form1
     Inherits System.Windows.Forms.Form
 
@@ -18,10 +17,10 @@ Partial Public Class form1
         Next
     End Sub
     Private Sub form1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        ' Key code 190 is the main-keyboard period and Keys.Decimal the keypad one. Either moves
+        ' Keys.OemPeriod is the main-keyboard period and Keys.Decimal the keypad one. Either moves
         ' focus to the next box in tab order, as Tab does, and suppressing the key keeps the dot
         ' out of the text. The form only sees these keys first when KeyPreview is on.
-        If e.KeyCode = 190 Or e.KeyCode = Keys.Decimal Then
+        If e.KeyCode = Keys.OemPeriod Or e.KeyCode = Keys.Decimal Then
             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
             e.SuppressKeyPress = True
 
