@@ -686,15 +686,13 @@ Public Module Subnet
     ''' </summary>
     Sub getSubnetMask(correctCidr As Integer, ByRef subnetArray() As Integer)
         'determines netmask from cidr notation
-        For a As Integer = 0 To 2
-            If correctCidr <= 16 Then
-                subnetArray = {userSubnet(3, correctCidr), 0, 0}
-            ElseIf correctCidr > 16 And correctCidr <= 24 Then
-                subnetArray = {255, userSubnet(3, correctCidr), 0}
-            ElseIf correctCidr > 24 Then
-                subnetArray = {255, 255, userSubnet(3, correctCidr)}
-            End If
-        Next
+        If correctCidr <= 16 Then
+            subnetArray = {userSubnet(3, correctCidr), 0, 0}
+        ElseIf correctCidr > 16 And correctCidr <= 24 Then
+            subnetArray = {255, userSubnet(3, correctCidr), 0}
+        ElseIf correctCidr > 24 Then
+            subnetArray = {255, 255, userSubnet(3, correctCidr)}
+        End If
     End Sub
 
     ''' <summary>

@@ -11,27 +11,15 @@ Partial Public Class form1
         clearform()
 
         Dim textBoxList As New List(Of Control)
-        Dim cidr As UInteger
-        Dim octet1 As UInteger
-        Dim octet2 As UInteger
-        Dim octet3 As UInteger
 
         Try 'save user inputs
-            ' Assigning text to the UInteger locals throws on empty, non-numeric or negative text
-            ' (e.g. "-1" overflows), which is why the Catch asks for a non-negative integer. Octet
-            ' 4 has no local copy and is range-checked straight from its textbox further down.
+            ' Assigning text to the UInteger variables throws on empty, non-numeric or negative
+            ' text (e.g. "-1" overflows), which is why the Catch asks for a non-negative integer.
+            ' Octet 4 is range-checked straight from its textbox further down.
             userCidr = cidrTextbox.Text
-            cidr = cidrTextbox.Text
-
-            octet1 = OctetTextbox1.Text
             userOctet1 = OctetTextbox1.Text
-
-            octet2 = OctetTextbox2.Text
             userOctet2 = OctetTextbox2.Text
-
-            octet3 = OctetTextbox3.Text
             userOctet3 = OctetTextbox3.Text
-
             userOctet4 = OctetTextbox4.Text
 
         Catch ex As Exception
@@ -114,7 +102,7 @@ Partial Public Class form1
             firstTierCorrectCidr = getCorrectCidr(firstTier) 'get correct cidr for largest network
             ' The Double quotient is rounded to the nearest whole number when stored in the
             ' Integer. A result of 1 means the largest tier's block is as big as the source block.
-            Dim firstTierDivideResult As Integer = CDbl(userSubnet(4, userCidr)) / CDbl(userSubnet(4, firstTierCorrectCidr)) 'get IPs of largest network
+            Dim firstTierDivideResult As Integer = userSubnet(4, userCidr) / userSubnet(4, firstTierCorrectCidr) 'get IPs of largest network
 
             ' Stops before any answer fields are unlocked or filled.
             If firstTierDivideResult = 1 Then
@@ -130,11 +118,11 @@ Partial Public Class form1
         End Try
 
         'Block if total num users are too big
-        If userSubnet(1, cidr) < firstTier Then 'the largest branch available
-            MsgBox("One of the branch's total users exceeds the maximum number of users for what your trying to subnet for. The combined total for all branches should be under " & userSubnet(1, cidr) & " users.")
+        If userSubnet(1, userCidr) < firstTier Then 'the largest branch available
+            MsgBox("One of the branch's total users exceeds the maximum number of users for what your trying to subnet for. The combined total for all branches should be under " & userSubnet(1, userCidr) & " users.")
             Exit Sub
-        ElseIf userSubnet(1, cidr) < firstTier + secondTier + thirdTier Then
-            MsgBox("The combined total number of users for all branches exceed the maximum number of users for what your trying to subnet for. The combined total for all branches should be under " & userSubnet(1, cidr) & " users.")
+        ElseIf userSubnet(1, userCidr) < firstTier + secondTier + thirdTier Then
+            MsgBox("The combined total number of users for all branches exceed the maximum number of users for what your trying to subnet for. The combined total for all branches should be under " & userSubnet(1, userCidr) & " users.")
             Exit Sub
         End If
 
@@ -168,11 +156,11 @@ Partial Public Class form1
 
         'start - Validate user input
 
-        If octet1 < 10 Or octet1 > 223 Then 'octet1 invalid range
+        If userOctet1 < 10 Or userOctet1 > 223 Then 'octet1 invalid range
             MsgBox("Invalid input. Input must be within range 10-192 for the first octet.")
-        ElseIf octet2 < 0 Or octet2 > 255 Then 'octet2 invalid range
+        ElseIf userOctet2 < 0 Or userOctet2 > 255 Then 'octet2 invalid range
             MsgBox("Invalid input. Input must be within range 0-255 for the second octet.")
-        ElseIf octet3 < 0 Or octet3 > 255 Then 'octet3 invalid range
+        ElseIf userOctet3 < 0 Or userOctet3 > 255 Then 'octet3 invalid range
             MsgBox("Invalid input. Input must be within range 0-255 for the third octet.")
         ElseIf OctetTextbox4.Text < 0 Or OctetTextbox4.Text > 255 Then 'octet4 invalid range
             MsgBox("Invalid input. Input must be within range 0-255 for the fourth octet.")
@@ -190,12 +178,12 @@ Partial Public Class form1
             Next
 
             'disable readonly on specific textboxes
-            If cidr >= 8 And cidr <= 15 Then 'first sig octet is readonly
+            If userCidr >= 8 And userCidr <= 15 Then 'first sig octet is readonly
                 For Each TB As TextBox In FindControlRecursive(textBoxList, Me, GetType(TextBox))
                     If TB.Tag = "octet1" Or TB.Tag = "subOctet1" Then
                         TB.ReadOnly = True
                         TB.TabStop = False
-                        TB.Text = octet1
+                        TB.Text = userOctet1
                         TB.BackColor = SystemColors.Control
                     ElseIf TB.Tag = "octet2" Or TB.Tag = "octet3" Or TB.Tag = "subOctet2" Or TB.Tag = "subOctet3" Then
                         TB.ReadOnly = False
@@ -215,16 +203,16 @@ Partial Public Class form1
                     End If
                 Next
 
-            ElseIf cidr > 15 And cidr < 24 Then
+            ElseIf userCidr > 15 And userCidr < 24 Then
                 For Each TB As TextBox In FindControlRecursive(textBoxList, Me, GetType(TextBox))
                     If TB.Tag = "octet1" Or TB.Tag = "octet2" Then
                         TB.ReadOnly = True
                         TB.TabStop = False
                         TB.BackColor = SystemColors.Control
                         If TB.Tag = "octet1" Then
-                            TB.Text = octet1
+                            TB.Text = userOctet1
                         ElseIf TB.Tag = "octet2" Then
-                            TB.Text = octet2
+                            TB.Text = userOctet2
                         End If
                     End If
                     If TB.Tag = "octet3" Or TB.Tag = "subOctet3" Then
@@ -244,7 +232,7 @@ Partial Public Class form1
                     End If
                 Next
 
-            ElseIf cidr > 23 And cidr < 33 Then
+            ElseIf userCidr > 23 And userCidr < 33 Then
 
                 For Each TB As TextBox In FindControlRecursive(textBoxList, Me, GetType(TextBox))
                     If TB.Tag = "octet1" Or TB.Tag = "octet2" Or TB.Tag = "octet3" Then
@@ -252,11 +240,11 @@ Partial Public Class form1
                         TB.TabStop = False
                         TB.BackColor = SystemColors.Control
                         If TB.Tag = "octet1" Then
-                            TB.Text = octet1
+                            TB.Text = userOctet1
                         ElseIf TB.Tag = "octet2" Then
-                            TB.Text = octet2
+                            TB.Text = userOctet2
                         ElseIf TB.Tag = "octet3" Then
-                            TB.Text = octet3
+                            TB.Text = userOctet3
                         End If
                     End If
                 Next
