@@ -185,46 +185,21 @@ Partial Public Class form1
     End Sub
 
     Private Sub firstTierBit_TextChanged(sender As Object, e As System.EventArgs) Handles sub0Bit.TextChanged
-        ' Clearing the box leaves its last colour in place rather than resetting it.
-        If sub0Bit.Text <> Nothing AndAlso IsNumeric(sub0Bit.Text) Then
-            If sub0Bit.Text = firstTierCorrectCidr Then
-                sub0Bit.BackColor = Color.LightBlue
-            Else
-                sub0Bit.BackColor = Color.LightCoral
-            End If
-        End If
+        markAnswer(sub0Bit, firstTierCorrectCidr)
     End Sub
 
     Private Sub secondTierBit_TextChanged(sender As Object, e As System.EventArgs) Handles STB0.TextChanged
-        If STB0.Text <> Nothing AndAlso IsNumeric(STB0.Text) Then
-            If STB0.Text = secondTierCorrectCidr Then
-                STB0.BackColor = Color.LightBlue
-            Else
-                STB0.BackColor = Color.LightCoral
-            End If
-        End If
+        markAnswer(STB0, secondTierCorrectCidr)
     End Sub
 
     Private Sub thirdTierBit_TextChanged(sender As Object, e As System.EventArgs) Handles TTB0.TextChanged
-        If TTB0.Text <> Nothing AndAlso IsNumeric(TTB0.Text) Then
-            If TTB0.Text = thirdTierCorrectCidr Then
-                TTB0.BackColor = Color.LightBlue
-            Else
-                TTB0.BackColor = Color.LightCoral
-            End If
-        End If
+        markAnswer(TTB0, thirdTierCorrectCidr)
     End Sub
 
     Private Sub WAN_TextChanged(sender As System.Object, e As System.EventArgs) Handles WAN0.TextChanged, WAN1.TextChanged
-        If Not sender.Text = Nothing AndAlso IsNumeric(sender.Text) Then
-            ' A WAN link always expects /30: four addresses, two usable hosts, one for each end of
-            ' the link.
-            If sender.Text = 30 Then
-                sender.BackColor = Color.LightBlue
-            Else
-                sender.BackColor = Color.LightCoral
-            End If
-        End If
+        ' A WAN link always expects /30: four addresses, two usable hosts, one for each end of
+        ' the link.
+        markAnswer(sender, 30)
     End Sub
 
     Private Sub firstTierNetwork_TextChanged(sender As System.Object, e As System.EventArgs) _
